@@ -1,5 +1,19 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: Der Windows Form-Designer ben鰐igt die folgende Prozedur
     'Sie kann mit dem Windows Form-Designer modifiziert werden.  
@@ -1788,4 +1802,160 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents Manual As System.Windows.Forms.HScrollBar
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents US As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Step1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Sweep As System.Windows.Forms.RadioButton
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents HScrollBar1 As System.Windows.Forms.HScrollBar
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents FS_Start As System.Windows.Forms.CheckBox
+    Friend WithEvents SAVE As System.Windows.Forms.Button
+    Friend WithEvents Connect As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents OPEN As System.Windows.Forms.Button
+    Friend WithEvents connected As System.Windows.Forms.Label
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+    Friend WithEvents Timer6 As System.Windows.Forms.Timer
+    Friend WithEvents Timer7 As System.Windows.Forms.Timer
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents FileSystemWatcher1 As System.IO.FileSystemWatcher
+    Friend WithEvents Timer8 As System.Windows.Forms.Timer
+    Friend WithEvents Fail_Sfae As System.Windows.Forms.CheckBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Direction As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Setting As System.Windows.Forms.CheckBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents EPA As System.Windows.Forms.HScrollBar
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton18 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton19 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton20 As System.Windows.Forms.RadioButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Process1 As System.Diagnostics.Process
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents RichTextBox2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Inputvolts1 As System.Windows.Forms.TextBox
+    Friend WithEvents Inputvolts2 As System.Windows.Forms.TextBox
+    Friend WithEvents current1 As System.Windows.Forms.TextBox
+    Friend WithEvents current2 As System.Windows.Forms.TextBox
+    Friend WithEvents deg_from_neutral1 As System.Windows.Forms.TextBox
+    Friend WithEvents deg_from_neutral2 As System.Windows.Forms.TextBox
+    Friend WithEvents motorvolts1 As System.Windows.Forms.TextBox
+    Friend WithEvents motorvolts2 As System.Windows.Forms.TextBox
+    Friend WithEvents pulse_in1 As System.Windows.Forms.TextBox
+    Friend WithEvents pulse_in2 As System.Windows.Forms.TextBox
+    Friend WithEvents Rectifie_filtered_torque1 As System.Windows.Forms.TextBox
+    Friend WithEvents Rectifie_filtered_torque2 As System.Windows.Forms.TextBox
+    Friend WithEvents deg_from_mech_center1 As System.Windows.Forms.TextBox
+    Friend WithEvents deg_from_mech_center2 As System.Windows.Forms.TextBox
+    Friend WithEvents Servo_firmware_version1 As System.Windows.Forms.TextBox
+    Friend WithEvents Servo_firmware_version2 As System.Windows.Forms.TextBox
+    Friend WithEvents Encoder1 As System.Windows.Forms.TextBox
+    Friend WithEvents Encoder2 As System.Windows.Forms.TextBox
+    Friend WithEvents Current_accumulator1 As System.Windows.Forms.TextBox
+    Friend WithEvents Current_accumulator2 As System.Windows.Forms.TextBox
+    Friend WithEvents Current_accumulator3 As System.Windows.Forms.TextBox
+    Friend WithEvents Current_accumulator4 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_travel1 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_travel2 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_travel3 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_travel4 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_hour1 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_hour2 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_hour3 As System.Windows.Forms.TextBox
+    Friend WithEvents Total_hour4 As System.Windows.Forms.TextBox
+    Friend WithEvents Peak_torque1 As System.Windows.Forms.TextBox
+    Friend WithEvents Peak_torque2 As System.Windows.Forms.TextBox
+    Friend WithEvents status As System.Windows.Forms.TextBox
+    Friend WithEvents settings_from_servo1 As System.Windows.Forms.TextBox
+    Friend WithEvents settings_from_servo2 As System.Windows.Forms.TextBox
+    Friend WithEvents settings_from_servo3 As System.Windows.Forms.TextBox
+    Friend WithEvents checksum1 As System.Windows.Forms.TextBox
+    Friend WithEvents checksum2 As System.Windows.Forms.TextBox
+    Friend WithEvents motorvolts As System.Windows.Forms.TextBox
+    Friend WithEvents pulse_in As System.Windows.Forms.TextBox
+    Friend WithEvents Rectifie_filtered_torque As System.Windows.Forms.TextBox
+    Friend WithEvents deg_from_mech_center As System.Windows.Forms.TextBox
+    Friend WithEvents Servo_firmware_version As System.Windows.Forms.TextBox
+    Friend WithEvents Encoder As System.Windows.Forms.TextBox
+    Friend WithEvents Current_accumulator As System.Windows.Forms.TextBox
+    Friend WithEvents Total_travel As System.Windows.Forms.TextBox
+    Friend WithEvents Total_hour As System.Windows.Forms.TextBox
+    Friend WithEvents Peak_torque As System.Windows.Forms.TextBox
+    Friend WithEvents checksum As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Timer9 As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Timer10 As System.Windows.Forms.Timer
+    Friend WithEvents Timer11 As System.Windows.Forms.Timer
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Button10 As System.Windows.Forms.CheckBox
 End Class
