@@ -3,10 +3,10 @@ Module Module1
     ' The frame that Manual_Scroll builds and sends: 128 to 185 the settings, 186 and 187 the
     ' checksum, 188 the end byte; 198 to 204 are the program's own copies and are never sent.
     Public write(204) As Byte
-    Public buf5() As Byte
-    Public bufRP(57) As Byte
+    Public readBuffer() As Byte
+    Public servoSettings(57) As Byte
     Public sbuf(3) As String
-    Public buf2, buf3, buf31 As Integer
+    Public bytesInQueue, queueStatus, bytesRead As Integer
     Public gHandle, gNumDevices As Integer
     Public a2, a3, a4, a5, b, c, ccc, f, SA, RC, RCC, EPAC, EPAP, EPAW, L61 As Integer
     Public L6, L62 As Double
