@@ -8,7 +8,7 @@ Module Module1
     Public sbuf(3) As String
     Public bytesInQueue, queueStatus, bytesRead As Integer
     Public gHandle, gNumDevices As Integer
-    Public a2, a3, a4, a5, b, c, ccc, f, SA, RC, RCC, EPAC, EPAP, EPAW, L61 As Integer
+    Public nextAddress, settingsDone, a4, autoMove, isConnected, c, shortReads, f, SA, RC, RCC, EPAC, EPAP, EPAW, L61 As Integer
     Public L6, L62 As Double
     Public sp As String = Application.StartupPath
 

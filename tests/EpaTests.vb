@@ -23,7 +23,7 @@ Public Class EpaTests
             write(133) = 0
             write(137) = 0
             Form.Button11.PerformClick()
-            WaitFor(Function() a3 = 1)
+            WaitFor(Function() settingsDone = 1)
             Assert.Equal(1600, write(132) * 256 + write(133))
             Assert.Equal(172, write(137))
             Assert.Equal(150, write(129))

@@ -14,7 +14,7 @@ Public Class OptionTests
             Form.RadioButton8.Checked = True
             Form.Direction.Checked = True
             Form.Button11.PerformClick()
-            WaitFor(Function() a3 = 1)
+            WaitFor(Function() settingsDone = 1)
             Assert.Equal({"Connected!!", "Connected!!"}, Messages)
             Assert.True(Form.RadioButton4.Checked And Form.RadioButton18.Checked And Form.RadioButton11.Checked)
             Assert.False(Form.Direction.Checked)
