@@ -8,8 +8,8 @@ Module Module1
     Public sbuf(3) As String
     Public bytesInQueue, queueStatus, bytesRead As Integer
     Public gHandle, gNumDevices As Integer
-    Public nextAddress, settingsDone, a4, autoMove, isConnected, c, shortReads, f, SA, RC, RCC, EPAC, EPAP, EPAW, L61 As Integer
-    Public L6, L62 As Double
+    Public nextAddress, settingsDone, a4, autoMove, isConnected, c, shortReads, f, SA, RC, RCC, EPAC, EPAP, EPAW, currentCount As Integer
+    Public currentSample, currentSum As Double
     Public sp As String = Application.StartupPath
 
 End Module
